@@ -70,6 +70,16 @@ Public Class SerializationTests
     End Sub
 
     <Fact>
+    Sub BinaryFormatterRoundTripsAStandaloneTable()
+        Dim ds As FacturasCompraDataSet = NewDataSet()
+        Dim copy As FacturasCompraDataSet.FacturasCompraDataTable = BinaryRoundTrip(ds.FacturasCompra)
+
+        AssertSameRows(ds.FacturasCompra, copy)
+        Assert.Equal(7, copy(1).PuntoVenta)
+        Assert.True(copy(1).IsImporteIVANull())
+    End Sub
+
+    <Fact>
     Sub ReadXmlRefusesAnInvoiceWithoutItsPuntoVenta()
         Dim xml As New StringWriter()
         NewDataSet().WriteXml(xml)
@@ -78,12 +88,12 @@ Public Class SerializationTests
         Assert.Throws(Of ConstraintException)(Sub() Call New FacturasCompraDataSet().ReadXml(New StringReader(broken)))
     End Sub
 
-    Private Function BinaryRoundTrip(ByVal ds As FacturasCompraDataSet) As FacturasCompraDataSet
+    Private Function BinaryRoundTrip(Of T)(ByVal graph As T) As T
         Dim formatter As New BinaryFormatter()
         Dim stream As New MemoryStream()
-        formatter.Serialize(stream, ds)
+        formatter.Serialize(stream, graph)
         stream.Position = 0
-        Return CType(formatter.Deserialize(stream), FacturasCompraDataSet)
+        Return CType(formatter.Deserialize(stream), T)
     End Function
 
 End Class
